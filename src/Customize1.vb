@@ -1,0 +1,53 @@
+Imports System.IO
+Public Class Customize1
+    Private Sub Customize1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            Dim path As String
+            Dim line As String
+            path = "C:\Users\Public\logviewer_cbo1.txt"
+            If path IsNot Nothing Then
+                ' If the shared file is missing or unreadable, the exception is swallowed and the
+                ' box keeps its designer default text.
+                Using sr As New StreamReader(path)
+                    line = sr.ReadToEnd()
+                    txtcontent1.Text = line.ToString
+                End Using
+            End If
+        Catch ex As Exception
+        Finally
+
+        End Try
+    End Sub
+    Public Property custom1() As TextBox
+        Get
+            Return Me.txtcontent1
+        End Get
+        Set(ByVal value As TextBox)
+            txtcontent1 = value
+        End Set
+    End Property
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
+        Me.txtcontent1.Clear()
+    End Sub
+
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        Me.Close()
+        ' A new Buscar1 instance is shown, not an earlier one.
+        Dim buscar As New Buscar1
+        buscar.Show()
+    End Sub
+    
+    Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        Try
+            Dim filename As String = "C:\Users\Public\logviewer_cbo1.txt"
+            ' CreateText replaces the whole file, so the box becomes the entire list; any failure
+            ' skips the confirmation silently.
+            Dim fs As StreamWriter = File.CreateText(filename)
+            fs.Write(txtcontent1.Text.ToString)
+            fs.Close()
+            MsgBox("Your customization has been saved", MsgBoxStyle.Information, "Editor Items ComboBox info")
+        Catch ex As Exception
+
+        End Try
+    End Sub
+End Class
