@@ -245,11 +245,12 @@ Public Class Form1
             ' Catch.
             If dgv2.CurrentRow.Selected Then
 
-                ' Rows are removed from the last selected index down, because each Remove shrinks
-                ' SelectedRows and would shift a forward index.
-                For i As Integer = dgv2.SelectedRows.Count - 1 To 0 Step -1
+                ' The selected rows' items are taken first, because each deletion changes
+                ' SelectedRows. They are deleted from the loaded table that dgv2 shows; under Mono,
+                ' Rows.Remove drops only the grid row and leaves the table as it was.
+                For Each item As DataRowView In dgv2.SelectedRows.Cast(Of DataGridViewRow).Select(Function(r) r.DataBoundItem).ToList()
 
-                    dgv2.Rows.Remove(dgv2.SelectedRows(i))
+                    item.Delete()
 
                 Next
 
@@ -547,24 +548,8 @@ Public Class Form1
 
         Try
 
-            Dim gridrow As Integer
-            Dim gridcol As Integer
-
-            Dim Values As DataGridViewCell
-
-            gridrow = 0
-            gridcol = 0
-
-            For Each r As DataGridViewRow In dgv2.Rows
-
-                For Each c As DataGridViewColumn In dgv2.Columns
-                    Values = dgv2.Rows(gridrow).Cells(gridcol)
-                    dgv2.Rows.RemoveAt(0) 'Solo remueve la primera fila
-                    gridcol = gridcol + 1
-                Next
-                gridcol = 0
-                gridrow = gridrow + 1
-            Next
+            ' The rows are cleared in the loaded table that dgv2 shows, so the grid follows it.
+            CType(dgv2.DataSource, DataTable).Rows.Clear()
 
 
         Catch ex As Exception
@@ -607,7 +592,8 @@ Public Class Form1
         Try
             Dim pos As Integer
 
-            If dgv2.SelectedRows(0).Index < dgv2.RowCount - 1 Then
+            ' The last row of dgv2 is the new-row placeholder, so the last data row is RowCount - 2.
+            If dgv2.SelectedRows(0).Index < dgv2.RowCount - 2 Then
 
                 pos = dgv2.SelectedRows(0).Index + 1
 
