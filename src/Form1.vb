@@ -413,6 +413,9 @@ Public Class Form1
         pp.WindowState = FormWindowState.Normal
         pp.StartPosition = FormStartPosition.CenterParent
         pp.Document.DocumentName = "LogViewer Print"
+        ' Mono's preview leaves its own print controller on the document, and the next preview
+        ' would draw no page with it, so the document gets a fresh one first.
+        MyPrintDocument1.PrintController = New StandardPrintController
 
         pp.ShowDialog()
 
@@ -801,6 +804,9 @@ Public Class Form1
         pp.WindowState = FormWindowState.Normal
         pp.StartPosition = FormStartPosition.CenterParent
         pp.Document.DocumentName = "LogViewer Print"
+        ' Mono's preview leaves its own print controller on the document, and the next preview
+        ' would draw no page with it, so the document gets a fresh one first.
+        MyPrintDocument1.PrintController = New StandardPrintController
 
         pp.ShowDialog()
 

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Drawing.Printing
 Imports ClosedXML.Excel
 Imports LogViewer
 
@@ -155,26 +154,29 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Sub PrinterShowsAPreviewOfTheGrid()
+    Sub PrinterShowsAPreviewOfTheGridEveryTime()
         Using window As Form1 = Opened(New Form1)
-            Dim shown As Form = Nothing
-            Answer(Sub() window.btnPrinter.PerformClick(), Sub(d)
-                                                                shown = d
-                                                                d.Close()
-                                                            End Sub)
-            Assert.IsType(Of PrintPreviewDialog)(shown)
-
-            Dim preview As New PreviewPrintController
-            window.MyPrintDocument1.PrintController = preview
-            window.MyPrintDocument1.Print()
-            Dim page As New Bitmap(preview.GetPreviewPageInfo()(0).Image)
-            Dim dark As Integer = 0
-            For x As Integer = 0 To page.Width - 1 Step 2
-                For y As Integer = 0 To page.Height - 1 Step 2
-                    If page.GetPixel(x, y).GetBrightness() < 0.5 Then dark += 1
-                Next
-            Next
-            Assert.True(dark > 0)
+            ' Export > Printer, then File > Print > Document Text: each preview draws the grid, seen
+            ' as ink: pixels neither of the preview's background nor of the blank page.
+            Dim ink As New List(Of Integer)
+            Dim look As Action(Of Form) =
+                Sub(d)
+                    Dim control As PrintPreviewControl = Find(Of PrintPreviewControl)(d, Function(c) True)
+                    Dim page As New Bitmap(control.Width, control.Height)
+                    control.DrawToBitmap(page, New Rectangle(Point.Empty, page.Size))
+                    Dim plain As Integer() = {page.GetPixel(0, 0).ToArgb(), Color.White.ToArgb()}
+                    ink.Add(0)
+                    For x As Integer = 0 To page.Width - 1
+                        For y As Integer = 0 To page.Height - 1
+                            If Not plain.Contains(page.GetPixel(x, y).ToArgb()) Then ink(ink.Count - 1) += 1
+                        Next
+                    Next
+                    d.Close()
+                End Sub
+            Answer(Sub() window.btnPrinter.PerformClick(), look)
+            Answer(Sub() window.AdvancedToolStripMenuItem1.PerformClick(), look)
+            Assert.Equal(2, ink.Count)
+            Assert.All(ink, Sub(n) Assert.True(n > 0))
         End Using
     End Sub
 
