@@ -247,9 +247,14 @@ Public Class Form1
 
                 ' The selected rows' items are taken first, because each deletion changes
                 ' SelectedRows. They are deleted from the loaded table that dgv2 shows; under Mono,
-                ' Rows.Remove drops only the grid row and leaves the table as it was.
+                ' Rows.Remove drops only the grid row and leaves the table as it was. The current
+                ' cell is cleared after the items are taken (before, Mono clears the selection) and
+                ' before each deletion, since a deletion can make another row current: a deleted
+                ' current row followed only by the new-row placeholder leaves Mono a broken current
+                ' cell that fails at the next click.
                 For Each item As DataRowView In dgv2.SelectedRows.Cast(Of DataGridViewRow).Select(Function(r) r.DataBoundItem).ToList()
 
+                    dgv2.CurrentCell = Nothing
                     item.Delete()
 
                 Next

@@ -83,14 +83,16 @@ Public Class Form1Tests
     <Fact>
     Sub RemoveRowTakesTheSelectedRowsOnly()
         Using window As Form1 = Opened(New Form1)
-            SelectRow(window.dgv2, 1)
-            window.dgv2.Rows(3).Selected = True
+            ' The last data row is current and selected first; only the placeholder follows it.
+            SelectRow(window.dgv2, 3)
+            window.dgv2.Rows(2).Selected = True
             window.btnRemove1.PerformClick()
             Assert.Equal(3, window.dgv2.RowCount)
             Assert.StartsWith("alpha one", CStr(window.dgv2(0, 0).Value))
-            Assert.StartsWith("gamma", CStr(window.dgv2(0, 1).Value))
+            Assert.StartsWith("beta", CStr(window.dgv2(0, 1).Value))
 
-            ' The current row is not among the selected ones.
+            ' Another row can then be made current, as a click does; here the current row is not
+            ' among the selected ones.
             SelectRow(window.dgv2, 0)
             window.dgv2.Rows(0).Selected = False
             window.dgv2.Rows(1).Selected = True
