@@ -519,9 +519,10 @@ Public Class Form1
                             hs.Cells(1, poscol) = dgv2.Columns(poscol - 1).HeaderText
 
                             ' Headers go to row 1 and data starts at row 2. Grid cell (column 0,
-                            ' row 0) lands in A2, and (column 2, row 3) lands in C5. Cells bound
-                            ' to DBNull export as empty text.
-                            hs.Cells(row + 2, col + 1) = dgv2(col, row).Value.ToString
+                            ' row 0) lands in A2, and (column 2, row 3) lands in C5. The formatted
+                            ' value gives text for every cell, the Edit column's buttons included;
+                            ' cells bound to DBNull export as empty text.
+                            hs.Cells(row + 2, col + 1) = dgv2(col, row).FormattedValue.ToString
 
                         Next
 
@@ -860,7 +861,7 @@ Public Class Form1
 
                             hs.Cells(1, poscol) = dgv2.Columns(poscol - 1).HeaderText
 
-                            hs.Cells(row + 2, col + 1) = dgv2(col, row).Value.ToString
+                            hs.Cells(row + 2, col + 1) = dgv2(col, row).FormattedValue.ToString
 
                         Next
 

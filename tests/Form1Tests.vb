@@ -134,18 +134,23 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Sub ExcelExportWritesTheHeaderAndTheRows()
+    Sub ExcelExportWritesTheHeaderAndTheRowsWithTheEditColumnShown()
         Using window As Form1 = Opened(New Form1)
-            Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xlsx")
-            Answer(Sub() window.btnExport1.PerformClick(), Choosing(path))
-            Using book As New XLWorkbook(path)
-                Dim sheet As IXLWorksheet = book.Worksheet("Sheet1")
-                Assert.Equal(window.dgv2.Columns(0).HeaderText, sheet.Cell(1, 1).GetString())
-                For row As Integer = 0 To LogLines.Length - 1
-                    Assert.Equal(CStr(window.dgv2(0, row).Value), sheet.Cell(row + 2, 1).GetString())
-                Next
-                Assert.True(sheet.Cell(1, 1).Style.Font.Bold)
-            End Using
+            SelectRow(window.dgv2, 1)
+            window.btnPlus1.PerformClick()
+            ' Export > Excel, then File > Save As > Log Files as Excel; a message would be dismissed.
+            For Each click As Action In New Action() {AddressOf window.btnExport1.PerformClick, AddressOf window.AdvancedToolStripMenuItem.PerformClick}
+                Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xlsx")
+                Answer(click, Choosing(path), AddressOf Dismiss)
+                Using book As New XLWorkbook(path)
+                    Dim sheet As IXLWorksheet = book.Worksheet("Sheet1")
+                    Assert.Equal(window.dgv2.Columns(0).HeaderText, sheet.Cell(1, 1).GetString())
+                    For row As Integer = 0 To LogLines.Length - 1
+                        Assert.Equal(CStr(window.dgv2(0, row).Value), sheet.Cell(row + 2, 1).GetString())
+                    Next
+                    Assert.True(sheet.Cell(1, 1).Style.Font.Bold)
+                End Using
+            Next
 
             ' File > Save As > Log Files as Excel, cancelled.
             Dim before As Integer = Directory.GetFiles(IO.Path.GetTempPath(), "*.xlsx").Length
