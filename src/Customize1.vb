@@ -40,14 +40,14 @@ Public Class Customize1
     Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Try
             Dim filename As String = "C:\Users\Public\logviewer_cbo1.txt"
-            ' CreateText replaces the whole file, so the box becomes the entire list; any failure
-            ' skips the confirmation silently.
+            ' CreateText replaces the whole file, so the box becomes the entire list; a failure
+            ' shows its message in place of the confirmation.
             Dim fs As StreamWriter = File.CreateText(filename)
             fs.Write(txtcontent1.Text.ToString)
             fs.Close()
             MsgBox("Your customization has been saved", MsgBoxStyle.Information, "Editor Items ComboBox info")
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class

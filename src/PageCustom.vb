@@ -20,7 +20,7 @@ Public Class PageCustom
             Me.Hide()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -90,6 +90,11 @@ Public Class WindowsTests
             page.Button1.PerformClick()
             Assert.Equal(New Size(437, 352), page.Size)
             page.txtPage1.Text = String.Join(Environment.NewLine, "www.one.example", "", "www.two.example")
+            ' A list that cannot be written says so, and the page stays open.
+            Directory.CreateDirectory(WebsiteList)
+            Assert.Single(Answer(Sub() page.btnSave.PerformClick(), AddressOf Dismiss))
+            Directory.Delete(WebsiteList)
+            Assert.True(page.Visible)
             Answer(Sub() page.btnSave.PerformClick(), AddressOf Dismiss)
             Assert.False(page.Visible)
         End Using
