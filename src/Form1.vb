@@ -86,6 +86,7 @@ Public Class Form1
         Dim sr As New StreamReader(filename)
 
         Dim wholeFile As String = sr.ReadToEnd()
+        sr.Close()
 
 
 
@@ -95,7 +96,7 @@ Public Class Form1
 
 
 
-        If lines.Count = -1 Then Return Nothing
+        If lines.Count = 0 Then Return Nothing
 
 
 
@@ -103,16 +104,16 @@ Public Class Form1
 
         ' Callers pass "" as delimiter. String.Split treats a separator list with no non-empty
         ' strings as whitespace, so fields break on spaces and tabs. The first line fixes the
-        ' column count. An empty file throws here because lines has no element 0.
+        ' column count. An empty file returns Nothing above, as lines has no element 0.
         columns = lines(0).Split(New String() {delimiter}, StringSplitOptions.None)
 
         For Each column In columns
 
             If header = True Then
 
-                ' Columns.Add with a name already in use throws DuplicateNameException, so a first
-                ' line with a repeated word fails the whole load.
-                dt.Columns.Add(column)
+                ' A word already used as a name gets the default name, as Columns.Add would throw
+                ' DuplicateNameException; the caption keeps the word.
+                dt.Columns.Add(If(dt.Columns.Contains(column), "", column))
 
                 dt.Columns(index).Caption = column
 
@@ -145,8 +146,9 @@ Public Class Form1
 
                 For Each column In columns
 
-                    ' A line with more fields than the first line throws IndexOutOfRange here. A
-                    ' line with fewer fields leaves the rest of the row as DBNull.
+                    ' A line with more fields than the first line gets a new column for each extra
+                    ' field. A line with fewer fields leaves the rest of the row as DBNull.
+                    If index = dt.Columns.Count Then dt.Columns.Add()
                     row.Item(index) = column.ToString()
 
                     index = index + 1
@@ -170,6 +172,7 @@ Public Class Form1
                 For Each line In columns
 
 
+                    If index = dt.Columns.Count Then dt.Columns.Add()
                     row.Item(index) = line.ToString()
 
                     index = index + 1
@@ -241,8 +244,7 @@ Public Class Form1
         Try
 
             ' Only the current row's selection is checked; other selected rows are removed along
-            ' with it. Errors, such as removing the uncommitted new row, are dropped by the empty
-            ' Catch.
+            ' with it. The uncommitted new row, if selected, has no item and is left out.
             If dgv2.CurrentRow.Selected Then
 
                 ' The selected rows' items are taken first, because each deletion changes
@@ -252,7 +254,7 @@ Public Class Form1
                 ' before each deletion, since a deletion can make another row current: a deleted
                 ' current row followed only by the new-row placeholder leaves Mono a broken current
                 ' cell that fails at the next click.
-                For Each item As DataRowView In dgv2.SelectedRows.Cast(Of DataGridViewRow).Select(Function(r) r.DataBoundItem).ToList()
+                For Each item As DataRowView In dgv2.SelectedRows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.DataBoundItem).ToList()
 
                     dgv2.CurrentCell = Nothing
                     item.Delete()
@@ -381,20 +383,22 @@ Public Class Form1
                 Dim lect As New IO.StreamReader(Imp)
 
                 Me.rtxt1.Text = lect.ReadToEnd() 'SourceFileSection rtxt1
+                lect.Close()
 
 
-                Dim xmlFile As XmlReader
                 ' XML parsing runs last, so a file that is not XML throws only after the grid and
                 ' raw text are filled. The empty Catch swallows that error and dgv0 keeps its
-                ' previous source.
-                xmlFile = XmlReader.Create(open1.FileName, New XmlReaderSettings())
+                ' previous source; Using closes the reader either way.
+                Using xmlFile As XmlReader = XmlReader.Create(open1.FileName, New XmlReaderSettings())
 
 
-                Dim ds As New DataSet()
+                    Dim ds As New DataSet()
 
-                ds.ReadXml(xmlFile)
+                    ds.ReadXml(xmlFile)
 
-                dgv0.DataSource = ds.Tables(0)
+                    dgv0.DataSource = ds.Tables(0)
+
+                End Using
 
 
             End If
@@ -609,10 +613,11 @@ Public Class Form1
             Else
 
                 MsgBox("No rows to move next", MsgBoxStyle.Exclamation, "Row next info")
+                pos = dgv2.SelectedRows(0).Index
 
             End If
 
-            ' As in btnPrevious_Click, pos is 0 after the message, so row 0 is selected.
+            ' After the message pos is the selected row, so the selection stays as it was.
             dgv2.Rows(pos).Selected = True
 
         Catch ex As Exception
@@ -695,17 +700,19 @@ Public Class Form1
                 Dim lect As New IO.StreamReader(Imp)
 
                 Me.rtxt1.Text = lect.ReadToEnd() 'SourceFileSection rtxt1
+                lect.Close()
 
 
-                Dim xmlFile As XmlReader
-                xmlFile = XmlReader.Create(open1.FileName, New XmlReaderSettings())
+                Using xmlFile As XmlReader = XmlReader.Create(open1.FileName, New XmlReaderSettings())
 
 
-                Dim ds As New DataSet()
+                    Dim ds As New DataSet()
 
-                ds.ReadXml(xmlFile)
+                    ds.ReadXml(xmlFile)
 
-                dgv0.DataSource = ds.Tables(0)
+                    dgv0.DataSource = ds.Tables(0)
+
+                End Using
 
 
             End If
@@ -903,8 +910,9 @@ Public Class Form1
 
         Dim grid As DataGridView = dgv2
         Dim dataGridViewCellStringFormat As New StringFormat(StringFormatFlags.LineLimit)
-        Dim iscolumnheader As Boolean = True
-        Dim rowNum As Integer = 0
+        ' Both are kept from one page to the next and reset after the last page.
+        Static iscolumnheader As Boolean = True
+        Static rowNum As Integer = 0
         Dim fontCustomHeader As New Font("Verdana", 22, GraphicsUnit.Point)
         Dim fontCell As New Font("Verdana", 9, GraphicsUnit.Point)
         Dim fontColumnHeader As New Font("Verdana", 10, FontStyle.Bold)
@@ -941,8 +949,8 @@ Public Class Form1
         End If
 
 
-        ' e.HasMorePages is never set, so every row goes onto one page. Rows past the bottom edge
-        ' fall outside the printed area.
+        ' When the next row would pass the bottom margin, e.HasMorePages asks for another page
+        ' and the rows go on there.
         While rowNum < grid.RowCount
 
             Dim gridrow As DataGridViewRow = grid.Rows(rowNum)
@@ -972,8 +980,14 @@ Public Class Form1
             currentY = currentY + rowHeight
             rowNum = rowNum + 1
 
+            If rowNum < grid.RowCount AndAlso currentY + grid.Rows(rowNum).Height > e.MarginBounds.Bottom Then
+                e.HasMorePages = True
+                Return
+            End If
+
         End While
 
+        iscolumnheader = True
         rowNum = 0
         grid = Nothing
 

@@ -24,6 +24,11 @@ Public Class Form1Tests
             Assert.Contains("beta two 2", window.rtxt1.Text)
             Assert.True(window.btnSearch2.Enabled)
             Assert.True(window.btnPrinter.Enabled)
+
+            ' Split into words (Mono does not split on "" as .NET Framework does): a repeated word
+            ' in the first line and a longer later line still load every word.
+            Dim words As DataTable = window.txt_to_data(TempFile(".log", "code code 1", "code 2 more words"), True, " ")
+            Assert.Equal({"code", "2", "more", "words"}, words.Rows(1).ItemArray)
         End Using
     End Sub
 
@@ -184,6 +189,14 @@ Public Class Form1Tests
             Answer(Sub() window.AdvancedToolStripMenuItem1.PerformClick(), look)
             Assert.Equal(2, ink.Count)
             Assert.All(ink, Sub(n) Assert.True(n > 0))
+
+            ' Rows past the bottom margin go on to a second page.
+            Dim pages As Integer
+            AddHandler window.MyPrintDocument1.BeginPrint, Sub() pages = 0
+            AddHandler window.MyPrintDocument1.PrintPage, Sub() pages += 1
+            Answer(Sub() window.btnOpen.PerformClick(), Choosing(TempFile(".log", Enumerable.Range(1, 60).Select(Function(i) "line " & i).ToArray())))
+            Answer(Sub() window.btnPrinter.PerformClick(), look)
+            Assert.Equal(2, pages)
         End Using
     End Sub
 
