@@ -910,9 +910,10 @@ Public Class Form1
 
         Dim grid As DataGridView = dgv2
         Dim dataGridViewCellStringFormat As New StringFormat(StringFormatFlags.LineLimit)
-        ' Both are kept from one page to the next and reset after the last page.
-        Static iscolumnheader As Boolean = True
+        ' rowNum is kept from one page to the next and reset after the last page, so the header
+        ' text stands in for the first row of the first page only.
         Static rowNum As Integer = 0
+        Dim iscolumnheader As Boolean = (rowNum = 0)
         Dim fontCustomHeader As New Font("Verdana", 22, GraphicsUnit.Point)
         Dim fontCell As New Font("Verdana", 9, GraphicsUnit.Point)
         Dim fontColumnHeader As New Font("Verdana", 10, FontStyle.Bold)
@@ -987,7 +988,6 @@ Public Class Form1
 
         End While
 
-        iscolumnheader = True
         rowNum = 0
         grid = Nothing
 
