@@ -92,8 +92,9 @@ Public Class WindowsTests
             page.txtPage1.Text = String.Join(Environment.NewLine, "www.one.example", "", "www.two.example")
             ' A list that cannot be written says so, and the page stays open.
             Directory.CreateDirectory(WebsiteList)
-            Assert.Single(Answer(Sub() page.btnSave.PerformClick(), AddressOf Dismiss))
+            Dim messages As List(Of String) = Answer(Sub() page.btnSave.PerformClick(), AddressOf Dismiss)
             Directory.Delete(WebsiteList)
+            Assert.Single(messages)
             Assert.True(page.Visible)
             Answer(Sub() page.btnSave.PerformClick(), AddressOf Dismiss)
             Assert.False(page.Visible)
