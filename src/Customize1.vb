@@ -37,7 +37,7 @@ Public Class Customize1
         buscar.Show()
     End Sub
     
-    Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Try
             Dim filename As String = "C:\Users\Public\logviewer_cbo1.txt"
             ' CreateText replaces the whole file, so the box becomes the entire list; a failure

@@ -65,7 +65,7 @@ Public Class Form1
     End Sub
 
 
-    Sub btnCombo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWebpage.Click
+    Sub btnWebpage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWebpage.Click
         Dim pagecustomshow As New PageCustom
         pagecustomshow.Show()
     End Sub
@@ -328,7 +328,7 @@ Public Class Form1
 
     'Open text and xml file
 
-    Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click
+    Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click
 
         Try
 
@@ -432,7 +432,7 @@ Public Class Form1
 
     'Paint row with a Color Dialog 
 
-    Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPaint.Click
+    Sub btnPaint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPaint.Click
 
         Try
 
@@ -630,7 +630,7 @@ Public Class Form1
     End Sub
 
     'Run PowerShell
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles btnPower.Click
+    Private Sub btnPower_Click(sender As Object, e As EventArgs) Handles btnPower.Click
 
         Dim strexeFilePowerShell As String = "powershell.exe"
         ' The bare executable name is resolved through the system path, and the started process is
@@ -640,7 +640,7 @@ Public Class Form1
     End Sub
 
     'Run Event Viewer
-    Private Sub Button4_Click_1(sender As Object, e As EventArgs) Handles btnEvent.Click
+    Private Sub btnEvent_Click(sender As Object, e As EventArgs) Handles btnEvent.Click
         Dim strexeFilePS As String = "eventvwr.exe"
         System.Diagnostics.Process.Start(strexeFilePS)
 

@@ -25,10 +25,9 @@ Public Class PageCustom
     End Sub
 
     ''' <summary>
-    ''' This handler is bound to btnClear and only empties the box; the file changes on the next
-    ''' Add.
+    ''' Only the box is emptied; the file changes on the next Add.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         'clear the textbox
         txtPage1.Clear()
     End Sub
@@ -117,7 +116,7 @@ Public Class PageCustom
         Process.Start(address.AbsoluteUri)
     End Sub
 
-    Private Sub ComboBox1_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo1.DropDown
+    Private Sub cbo1_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo1.DropDown
         If Me.cbo1.Items.Count = 0 Then
             MessageBox.Show("Customize your website is strongly recommended", "Customize info", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
@@ -127,7 +126,7 @@ Public Class PageCustom
         Me.Size = New Size(437, 352)
     End Sub
 
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.Size = New Size(437, 127)
     End Sub
 End Class
