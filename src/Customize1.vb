@@ -3,14 +3,12 @@ Public Class Customize1
     Private Sub Customize1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Dim path As String
-            Dim line As String
             path = "C:\Users\Public\logviewer_cbo1.txt"
             If path IsNot Nothing Then
                 ' If the shared file is missing or unreadable, the exception is swallowed and the
                 ' box keeps its designer default text.
                 Using sr As New StreamReader(path)
-                    line = sr.ReadToEnd()
-                    txtcontent1.Text = line.ToString
+                    txtcontent1.Text = sr.ReadToEnd()
                 End Using
             End If
         Catch ex As Exception
@@ -43,7 +41,7 @@ Public Class Customize1
             ' CreateText replaces the whole file, so the box becomes the entire list; a failure
             ' shows its message in place of the confirmation.
             Dim fs As StreamWriter = File.CreateText(filename)
-            fs.Write(txtcontent1.Text.ToString)
+            fs.Write(txtcontent1.Text)
             fs.Close()
             MsgBox("Your customization has been saved", MsgBoxStyle.Information, "Editor Items ComboBox info")
         Catch ex As Exception

@@ -149,7 +149,7 @@ Public Class Form1
                     ' A line with more fields than the first line gets a new column for each extra
                     ' field. A line with fewer fields leaves the rest of the row as DBNull.
                     If index = dt.Columns.Count Then dt.Columns.Add()
-                    row.Item(index) = column.ToString()
+                    row.Item(index) = column
 
                     index = index + 1
 
@@ -173,7 +173,7 @@ Public Class Form1
 
 
                     If index = dt.Columns.Count Then dt.Columns.Add()
-                    row.Item(index) = line.ToString()
+                    row.Item(index) = line
 
                     index = index + 1
 
@@ -349,9 +349,7 @@ Public Class Form1
 
                 ' Only FileName, the first selected file, is read, even with Multiselect on. The
                 ' same file is opened three times: as a table, as raw text and as XML.
-                Dim TextXLS As DataTable = txt_to_data(open1.FileName, True, "") 'Section to DGV
-
-                dgv2.DataSource = TextXLS
+                dgv2.DataSource = txt_to_data(open1.FileName, True, "") 'Section to DGV
 
                 For Each r As DataGridViewRow In dgv2.Rows
                     If dgv2.RowCount > 0 Then
@@ -377,10 +375,7 @@ Public Class Form1
                 btnExport1.Enabled = True
                 btnPrinter.Enabled = True
 
-                Dim Imp As FileStream
-                Imp = File.OpenRead(open1.FileName)
-
-                Dim lect As New IO.StreamReader(Imp)
+                Dim lect As New IO.StreamReader(File.OpenRead(open1.FileName))
 
                 Me.rtxt1.Text = lect.ReadToEnd() 'SourceFileSection rtxt1
                 lect.Close()
@@ -480,10 +475,6 @@ Public Class Form1
 
         Try
 
-            Dim miVariant As Object
-            ' Passing Missing.Value makes Workbooks.Add use its default template.
-            miVariant = Reflection.Missing.Value
-
             Dim oSaveFileDialog As New SaveFileDialog()
             oSaveFileDialog.FileName = "LogViewer"
             oSaveFileDialog.DefaultExt = ".xlsx"
@@ -494,7 +485,8 @@ Public Class Form1
             If (oSaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK) Then
 
                 Dim app As New Excel.Application
-                Dim wb As Excel.Workbook = app.Workbooks.Add(miVariant)
+                ' Passing Missing.Value makes Workbooks.Add use its default template.
+                Dim wb As Excel.Workbook = app.Workbooks.Add(Reflection.Missing.Value)
                 ' The sheet is looked up by the default name Excel gives the first sheet of a new
                 ' workbook.
                 Dim hs As Excel.Worksheet = wb.Sheets("sheet1")
@@ -632,17 +624,15 @@ Public Class Form1
     'Run PowerShell
     Private Sub btnPower_Click(sender As Object, e As EventArgs) Handles btnPower.Click
 
-        Dim strexeFilePowerShell As String = "powershell.exe"
         ' The bare executable name is resolved through the system path, and the started process is
         ' not tracked.
-        System.Diagnostics.Process.Start(strexeFilePowerShell)
+        System.Diagnostics.Process.Start("powershell.exe")
 
     End Sub
 
     'Run Event Viewer
     Private Sub btnEvent_Click(sender As Object, e As EventArgs) Handles btnEvent.Click
-        Dim strexeFilePS As String = "eventvwr.exe"
-        System.Diagnostics.Process.Start(strexeFilePS)
+        System.Diagnostics.Process.Start("eventvwr.exe")
 
     End Sub
 
@@ -667,9 +657,7 @@ Public Class Form1
 
             If open1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-                Dim TextXLS As DataTable = txt_to_data(open1.FileName, True, "") 'Section to DGV
-
-                dgv2.DataSource = TextXLS
+                dgv2.DataSource = txt_to_data(open1.FileName, True, "") 'Section to DGV
 
                 For Each r As DataGridViewRow In dgv2.Rows
                     If dgv2.RowCount > 0 Then
@@ -694,10 +682,7 @@ Public Class Form1
                 btnExport1.Enabled = True
                 btnPrinter.Enabled = True
 
-                Dim Imp As FileStream
-                Imp = File.OpenRead(open1.FileName)
-
-                Dim lect As New IO.StreamReader(Imp)
+                Dim lect As New IO.StreamReader(File.OpenRead(open1.FileName))
 
                 Me.rtxt1.Text = lect.ReadToEnd() 'SourceFileSection rtxt1
                 lect.Close()
@@ -728,9 +713,8 @@ Public Class Form1
     'Send email
     Private Sub HelpTopicF1ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HelpTopicF1ToolStripMenuItem.Click
 
-        Dim strexeFile As String = "info@logtool.example"
         ' The "mailto:" string goes to the shell, which opens the default mail handler.
-        System.Diagnostics.Process.Start("mailto:" & strexeFile)
+        System.Diagnostics.Process.Start("mailto:info@logtool.example")
 
     End Sub
 
@@ -739,9 +723,6 @@ Public Class Form1
     Private Sub AdvancedToolStripMenuItem_Click(sender As Object, e As EventArgs)
 
         Try
-
-            Dim miVariant As Object
-            miVariant = Reflection.Missing.Value
 
             Dim oSaveFileDialog As New SaveFileDialog()
             oSaveFileDialog.FileName = "LogViewer"
@@ -753,7 +734,7 @@ Public Class Form1
             If (oSaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK) Then
 
                 Dim app As New Excel.Application
-                Dim wb As Excel.Workbook = app.Workbooks.Add(miVariant)
+                Dim wb As Excel.Workbook = app.Workbooks.Add(Reflection.Missing.Value)
                 Dim hs As Excel.Worksheet = wb.Sheets("sheet1")
 
                 With hs
@@ -831,9 +812,6 @@ Public Class Form1
 
         Try
 
-            Dim miVariant As Object
-            miVariant = Reflection.Missing.Value
-
             Dim oSaveFileDialog As New SaveFileDialog()
             oSaveFileDialog.FileName = "LogViewer"
             oSaveFileDialog.DefaultExt = ".xlsx"
@@ -844,7 +822,7 @@ Public Class Form1
             If (oSaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK) Then
 
                 Dim app As New Excel.Application
-                Dim wb As Excel.Workbook = app.Workbooks.Add(miVariant)
+                Dim wb As Excel.Workbook = app.Workbooks.Add(Reflection.Missing.Value)
                 Dim hs As Excel.Worksheet = wb.Sheets("sheet1")
 
                 With hs
@@ -914,9 +892,6 @@ Public Class Form1
         ' text stands in for the first row of the first page only.
         Static rowNum As Integer = 0
         Dim iscolumnheader As Boolean = (rowNum = 0)
-        Dim fontCustomHeader As New Font("Verdana", 22, GraphicsUnit.Point)
-        Dim fontCell As New Font("Verdana", 9, GraphicsUnit.Point)
-        Dim fontColumnHeader As New Font("Verdana", 10, FontStyle.Bold)
         Dim currentY As Single = e.MarginBounds.Top
 
         If MyPrintDocument1.DefaultPageSettings.Landscape = True Then
@@ -989,7 +964,6 @@ Public Class Form1
         End While
 
         rowNum = 0
-        grid = Nothing
 
     End Sub
 
@@ -999,8 +973,7 @@ Public Class Form1
         dgv0.ForeColor = Color.Black
     End Sub
     Private Sub VisitWebsiteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VisitWebsiteToolStripMenuItem.Click
-        Dim StrexeFile As String = "www.logtool.example"
-        System.Diagnostics.Process.Start(StrexeFile)
+        System.Diagnostics.Process.Start("www.logtool.example")
 
     End Sub
 

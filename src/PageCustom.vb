@@ -12,7 +12,7 @@ Public Class PageCustom
             ' CreateText overwrites the file, so the box contents replace every saved entry.
             Dim sw As StreamWriter = File.CreateText(filepath)
 
-            sw.Write(txtPage1.Text.ToString)
+            sw.Write(txtPage1.Text)
 
             sw.Close()
 
@@ -43,10 +43,7 @@ Public Class PageCustom
                 ' stays empty and the box keeps its designer text.
                 Using sr As New StreamReader(filepath)
 
-                    Dim Text As String
-                    Text = sr.ReadToEnd()
-
-                    txtPage1.Text = Text.ToString
+                    txtPage1.Text = sr.ReadToEnd()
 
                 End Using
 
@@ -103,9 +100,7 @@ Public Class PageCustom
         End Try
     End Sub
     Private Sub web()
-        Dim web As Object
-        web = cbo1.SelectedItem
-        Dim url = web.ToString
+        Dim url = cbo1.SelectedItem.ToString
         Dim address As Uri = Nothing
         If Not Uri.TryCreate(url, UriKind.Absolute, address) OrElse _
            (address.Scheme <> Uri.UriSchemeHttp AndAlso address.Scheme <> Uri.UriSchemeHttps) Then
