@@ -10,27 +10,16 @@ End Enum
 Public Class Application
     Public ReadOnly Property Workbooks As New Workbooks
 
+    ' There is no Excel process to end; each workbook is released by its own Close.
     Public Sub Quit()
-        Workbooks.CloseAll()
     End Sub
 End Class
 
 Public Class Workbooks
-    Private ReadOnly opened As New List(Of Workbook)
-
     ' A new workbook holds one sheet named "Sheet1"; the template argument is not used.
     Public Function Add(Optional template As Object = Nothing) As Workbook
-        Dim book As New Workbook
-        opened.Add(book)
-        Return book
+        Return New Workbook
     End Function
-
-    Friend Sub CloseAll()
-        For Each book As Workbook In opened
-            book.Close()
-        Next
-        opened.Clear()
-    End Sub
 End Class
 
 Public Class Workbook
