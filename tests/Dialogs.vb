@@ -55,8 +55,13 @@ Friend Module Dialogs
                End Sub
     End Function
 
+    ' A new name in the temp folder.
+    Function TempPath(extension As String) As String
+        Return IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & extension)
+    End Function
+
     Function TempFile(extension As String, ParamArray lines As String()) As String
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & extension)
+        Dim path As String = TempPath(extension)
         File.WriteAllText(path, String.Join(Environment.NewLine, lines) & Environment.NewLine)
         Return path
     End Function

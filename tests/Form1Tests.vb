@@ -145,7 +145,7 @@ Public Class Form1Tests
             window.btnPlus1.PerformClick()
             ' Export > Excel, then File > Save As > Log Files as Excel; a message would be dismissed.
             For Each click As Action In New Action() {AddressOf window.btnExport1.PerformClick, AddressOf window.AdvancedToolStripMenuItem.PerformClick}
-                Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xlsx")
+                Dim path As String = TempPath(".xlsx")
                 Answer(click, Choosing(path), AddressOf Dismiss)
                 Using book As New XLWorkbook(path)
                     Dim sheet As IXLWorksheet = book.Worksheet("Sheet1")
@@ -202,7 +202,7 @@ Public Class Form1Tests
 
     <Fact>
     Sub PowerShellAndEventViewerStartTheirPrograms()
-        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        Dim folder As String = TempPath("")
         Directory.CreateDirectory(folder)
         Dim program As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/program.sh"))
         For Each name As String In {"powershell.exe", "eventvwr.exe"}
